@@ -59,59 +59,59 @@ Public Class Utilidades
     End Sub
     Private Shared Sub ActualizaCampos(bd As velsanorEntities)
         Try
-            Dim mrec As IEnumerable(Of Data.Objects.ObjectStateEntry)
+            Dim mrec As IEnumerable(Of Data.Entity.Core.Objects.ObjectStateEntry)
             ' Each block filters the tracked entries by entity set name, compared in lower case.
             ' Added recaudaciones are stamped with creator and date before their balances are
             ' applied.
-            mrec = bd.ObjectStateManager.GetObjectStateEntries(Data.EntityState.Added).Where(Function(x) x.EntitySet.Name.ToLower = "recaudaciones")
+            mrec = bd.ObjectStateManager.GetObjectStateEntries(Data.Entity.EntityState.Added).Where(Function(x) x.EntitySet.Name.ToLower = "recaudaciones")
             AsignaidUsuarioCreadorRecaudaciones(bd, mrec)
             ActualizaRecaudacionesAñadidas(bd, mrec)
-            mrec = bd.ObjectStateManager.GetObjectStateEntries(Data.EntityState.Deleted).Where(Function(x) x.EntitySet.Name.ToLower = "recaudaciones")
+            mrec = bd.ObjectStateManager.GetObjectStateEntries(Data.Entity.EntityState.Deleted).Where(Function(x) x.EntitySet.Name.ToLower = "recaudaciones")
             ActualizaRecaudacionesEliminadas(bd, mrec)
             ' Modified recaudaciones go through both the added and the deleted routines. The added
             ' one applies the current values and the deleted one reverses the original values, so
             ' only the difference lands. For example, changing importe from 20.00 to 30.00 lowers
             ' SaldoProvisional by 30.00 and raises it by 20.00, a net 10.00 less.
-            mrec = bd.ObjectStateManager.GetObjectStateEntries(Data.EntityState.Modified).Where(Function(x) x.EntitySet.Name.ToLower = "recaudaciones")
+            mrec = bd.ObjectStateManager.GetObjectStateEntries(Data.Entity.EntityState.Modified).Where(Function(x) x.EntitySet.Name.ToLower = "recaudaciones")
             ActualizaFechasRecaudaciones(bd, mrec)
             ActualizaRecaudacionesAñadidas(bd, mrec)
             ActualizaRecaudacionesEliminadas(bd, mrec)
-            mrec = bd.ObjectStateManager.GetObjectStateEntries(Data.EntityState.Added).Where(Function(x) x.EntitySet.Name.ToLower = "liquidaciones")
+            mrec = bd.ObjectStateManager.GetObjectStateEntries(Data.Entity.EntityState.Added).Where(Function(x) x.EntitySet.Name.ToLower = "liquidaciones")
             ActualizaLiquidacionesAñadidas(bd, mrec)
             AsignaidUsuarioCreadorLiquidaciones(bd, mrec)
-            mrec = bd.ObjectStateManager.GetObjectStateEntries(Data.EntityState.Deleted).Where(Function(x) x.EntitySet.Name.ToLower = "liquidaciones")
+            mrec = bd.ObjectStateManager.GetObjectStateEntries(Data.Entity.EntityState.Deleted).Where(Function(x) x.EntitySet.Name.ToLower = "liquidaciones")
             ActualizaliquidacionesEliminadas(bd, mrec)
-            mrec = bd.ObjectStateManager.GetObjectStateEntries(Data.EntityState.Modified).Where(Function(x) x.EntitySet.Name.ToLower = "liquidaciones")
+            mrec = bd.ObjectStateManager.GetObjectStateEntries(Data.Entity.EntityState.Modified).Where(Function(x) x.EntitySet.Name.ToLower = "liquidaciones")
             ActualizaFechasLiquidaciones(bd, mrec)
             ActualizaLiquidacionesAñadidas(bd, mrec)
             ActualizaliquidacionesEliminadas(bd, mrec)
-            mrec = bd.ObjectStateManager.GetObjectStateEntries(Data.EntityState.Added).Where(Function(x) x.EntitySet.Name.ToLower = "conciliaciones")
+            mrec = bd.ObjectStateManager.GetObjectStateEntries(Data.Entity.EntityState.Added).Where(Function(x) x.EntitySet.Name.ToLower = "conciliaciones")
             AsignaidUsuarioCreadorConciliaciones(bd, mrec)
-            mrec = bd.ObjectStateManager.GetObjectStateEntries(Data.EntityState.Modified).Where(Function(x) x.EntitySet.Name.ToLower = "conciliaciones")
+            mrec = bd.ObjectStateManager.GetObjectStateEntries(Data.Entity.EntityState.Modified).Where(Function(x) x.EntitySet.Name.ToLower = "conciliaciones")
             ActualizaFechasConciliaciones(bd, mrec)
-            mrec = bd.ObjectStateManager.GetObjectStateEntries(Data.EntityState.Added).Where(Function(x) x.EntitySet.Name.ToLower = "incidenciaslecturasrecaudaciones")
+            mrec = bd.ObjectStateManager.GetObjectStateEntries(Data.Entity.EntityState.Added).Where(Function(x) x.EntitySet.Name.ToLower = "incidenciaslecturasrecaudaciones")
             AsignaidUsuarioCreadorIncidenciasRecaudaciones(bd, mrec)
-            mrec = bd.ObjectStateManager.GetObjectStateEntries(Data.EntityState.Added).Where(Function(x) x.EntitySet.Name.ToLower = "liquidacionestalonarios")
+            mrec = bd.ObjectStateManager.GetObjectStateEntries(Data.Entity.EntityState.Added).Where(Function(x) x.EntitySet.Name.ToLower = "liquidacionestalonarios")
             ActualizaTalonariosAñadidos(bd, mrec)
-            mrec = bd.ObjectStateManager.GetObjectStateEntries(Data.EntityState.Deleted).Where(Function(x) x.EntitySet.Name.ToLower = "liquidacionestalonarios")
+            mrec = bd.ObjectStateManager.GetObjectStateEntries(Data.Entity.EntityState.Deleted).Where(Function(x) x.EntitySet.Name.ToLower = "liquidacionestalonarios")
             ActualizaTalonariosEliminados(bd, mrec)
             ' Ticket-book lines are paired the same way. The new NumeroBilletes comes off the
             ' talonario the line now points to, and the original NumeroBilletes goes back to the
             ' original idTalonario, so moving a line between talonarios adjusts both.
-            mrec = bd.ObjectStateManager.GetObjectStateEntries(Data.EntityState.Modified).Where(Function(x) x.EntitySet.Name.ToLower = "liquidacionestalonarios")
+            mrec = bd.ObjectStateManager.GetObjectStateEntries(Data.Entity.EntityState.Modified).Where(Function(x) x.EntitySet.Name.ToLower = "liquidacionestalonarios")
             ActualizaTalonariosAñadidos(bd, mrec)
             ActualizaTalonariosEliminados(bd, mrec)
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
         End Try
     End Sub
-    Private Shared Sub ActualizaTalonariosAñadidos(bd As velsanorEntities, ByVal mrec As IEnumerable(Of Data.Objects.ObjectStateEntry))
+    Private Shared Sub ActualizaTalonariosAñadidos(bd As velsanorEntities, ByVal mrec As IEnumerable(Of Data.Entity.Core.Objects.ObjectStateEntry))
         Try
             ' Adding a ticket-book line takes its NumeroBilletes from the talonario's
             ' BilletesSinVender. For example, 50 unsold minus a 10-ticket line leaves 40, and
             ' deleting the line gives the 10 back.
             If mrec.Count > 0 Then
-                For Each re As Data.Objects.ObjectStateEntry In mrec
+                For Each re As Data.Entity.Core.Objects.ObjectStateEntry In mrec
                     Dim liqt As liquidacionestalonarios = re.Entity
                     With liqt.talonarios
                         .BilletesSinVender -= liqt.NumeroBilletes
@@ -122,10 +122,10 @@ Public Class Utilidades
             Throw New Exception(ex.Message, ex)
         End Try
     End Sub
-    Private Shared Sub ActualizaTalonariosEliminados(bd As velsanorEntities, ByVal mre As IEnumerable(Of Data.Objects.ObjectStateEntry))
+    Private Shared Sub ActualizaTalonariosEliminados(bd As velsanorEntities, ByVal mre As IEnumerable(Of Data.Entity.Core.Objects.ObjectStateEntry))
         Try
             If mre.Count > 0 Then
-                For Each re As Data.Objects.ObjectStateEntry In mre
+                For Each re As Data.Entity.Core.Objects.ObjectStateEntry In mre
                     ' Original values are used so that the ticket count goes back to the talonario
                     ' the line was stored against.
                     Dim rec = re.OriginalValues
@@ -140,13 +140,13 @@ Public Class Utilidades
             Throw New Exception(ex.Message, ex)
         End Try
     End Sub
-    Private Shared Sub AsignaidUsuarioCreadorIncidenciasRecaudaciones(bd As velsanorEntities, ByVal ms As IEnumerable(Of Data.Objects.ObjectStateEntry))
+    Private Shared Sub AsignaidUsuarioCreadorIncidenciasRecaudaciones(bd As velsanorEntities, ByVal ms As IEnumerable(Of Data.Entity.Core.Objects.ObjectStateEntry))
         Try
             If ms.Count > 0 Then
                 ' One server time is read per batch, so every row stamped in the same save gets
                 ' the same value.
                 Dim ahora = AhoraSqlServer(bd)
-                For Each re As Data.Objects.ObjectStateEntry In ms
+                For Each re As Data.Entity.Core.Objects.ObjectStateEntry In ms
                     Dim rec As incidenciaslecturasrecaudaciones = re.Entity
                     rec.Fecha = ahora
                     rec.idUsuarioCreador = idUsuario
@@ -156,11 +156,11 @@ Public Class Utilidades
             Throw New Exception(ex.Message, ex)
         End Try
     End Sub
-    Private Shared Sub AsignaidUsuarioCreadorRecaudaciones(bd As velsanorEntities, ByVal ms As IEnumerable(Of Data.Objects.ObjectStateEntry))
+    Private Shared Sub AsignaidUsuarioCreadorRecaudaciones(bd As velsanorEntities, ByVal ms As IEnumerable(Of Data.Entity.Core.Objects.ObjectStateEntry))
         Try
             If ms.Count > 0 Then
                 Dim ahora = AhoraSqlServer(bd)
-                For Each re As Data.Objects.ObjectStateEntry In ms
+                For Each re As Data.Entity.Core.Objects.ObjectStateEntry In ms
                     Dim rec As recaudaciones = re.Entity
                     rec.FechaCreacion = ahora
                     rec.idUsuarioCreador = idUsuario
@@ -170,11 +170,11 @@ Public Class Utilidades
             Throw New Exception(ex.Message, ex)
         End Try
     End Sub
-    Private Shared Sub AsignaidUsuarioCreadorLiquidaciones(bd As velsanorEntities, ByVal ms As IEnumerable(Of Data.Objects.ObjectStateEntry))
+    Private Shared Sub AsignaidUsuarioCreadorLiquidaciones(bd As velsanorEntities, ByVal ms As IEnumerable(Of Data.Entity.Core.Objects.ObjectStateEntry))
         Try
             If ms.Count > 0 Then
                 Dim ahora = AhoraSqlServer(bd)
-                For Each re As Data.Objects.ObjectStateEntry In ms
+                For Each re As Data.Entity.Core.Objects.ObjectStateEntry In ms
                     Dim rec As liquidaciones = re.Entity
                     rec.FechaCreacion = ahora
                     rec.idUsuarioCreador = idUsuario
@@ -184,11 +184,11 @@ Public Class Utilidades
             Throw New Exception(ex.Message, ex)
         End Try
     End Sub
-    Private Shared Sub AsignaidUsuarioCreadorConciliaciones(bd As velsanorEntities, ByVal ms As IEnumerable(Of Data.Objects.ObjectStateEntry))
+    Private Shared Sub AsignaidUsuarioCreadorConciliaciones(bd As velsanorEntities, ByVal ms As IEnumerable(Of Data.Entity.Core.Objects.ObjectStateEntry))
         Try
             If ms.Count > 0 Then
                 Dim ahora = AhoraSqlServer(bd)
-                For Each re As Data.Objects.ObjectStateEntry In ms
+                For Each re As Data.Entity.Core.Objects.ObjectStateEntry In ms
                     Dim rec As conciliaciones = re.Entity
                     rec.FechaCreacion = ahora
                     rec.FechaEstado = ahora
@@ -199,11 +199,11 @@ Public Class Utilidades
             Throw New Exception(ex.Message, ex)
         End Try
     End Sub
-    Private Shared Sub ActualizaFechasConciliaciones(bd As velsanorEntities, ByVal ms As IEnumerable(Of Data.Objects.ObjectStateEntry))
+    Private Shared Sub ActualizaFechasConciliaciones(bd As velsanorEntities, ByVal ms As IEnumerable(Of Data.Entity.Core.Objects.ObjectStateEntry))
         Try
             If ms.Count > 0 Then
                 Dim ahora = AhoraSqlServer(bd)
-                For Each re As Data.Objects.ObjectStateEntry In ms
+                For Each re As Data.Entity.Core.Objects.ObjectStateEntry In ms
                     Dim entidad As conciliaciones = re.Entity
                     ' FechaEstado moves only when Estado itself was changed, while
                     ' FechaModificacion and the modifier move on any change.
@@ -218,11 +218,11 @@ Public Class Utilidades
             Throw New Exception(ex.Message, ex)
         End Try
     End Sub
-    Private Shared Sub ActualizaFechasRecaudaciones(bd As velsanorEntities, ByVal ms As IEnumerable(Of Data.Objects.ObjectStateEntry))
+    Private Shared Sub ActualizaFechasRecaudaciones(bd As velsanorEntities, ByVal ms As IEnumerable(Of Data.Entity.Core.Objects.ObjectStateEntry))
         Try
             If ms.Count > 0 Then
                 Dim ahora = AhoraSqlServer(bd)
-                For Each re As Data.Objects.ObjectStateEntry In ms
+                For Each re As Data.Entity.Core.Objects.ObjectStateEntry In ms
                     Dim rec As recaudaciones = re.Entity
                     rec.FechaModificacion = ahora
                     rec.idUsuarioModificador = idUsuario
@@ -232,11 +232,11 @@ Public Class Utilidades
             Throw New Exception(ex.Message, ex)
         End Try
     End Sub
-    Private Shared Sub ActualizaFechasLiquidaciones(bd As velsanorEntities, ByVal ms As IEnumerable(Of Data.Objects.ObjectStateEntry))
+    Private Shared Sub ActualizaFechasLiquidaciones(bd As velsanorEntities, ByVal ms As IEnumerable(Of Data.Entity.Core.Objects.ObjectStateEntry))
         Try
             If ms.Count > 0 Then
                 Dim ahora = AhoraSqlServer(bd)
-                For Each re As Data.Objects.ObjectStateEntry In ms
+                For Each re As Data.Entity.Core.Objects.ObjectStateEntry In ms
                     Dim rec As liquidaciones = re.Entity
                     rec.FechaModificacion = ahora
                     rec.idUsuarioModificador = idUsuario
@@ -246,10 +246,10 @@ Public Class Utilidades
             Throw New Exception(ex.Message, ex)
         End Try
     End Sub
-    Private Shared Sub ActualizaRecaudacionesAñadidas(bd As velsanorEntities, ByVal ms As IEnumerable(Of Data.Objects.ObjectStateEntry))
+    Private Shared Sub ActualizaRecaudacionesAñadidas(bd As velsanorEntities, ByVal ms As IEnumerable(Of Data.Entity.Core.Objects.ObjectStateEntry))
         Try
             If ms.Count > 0 Then
-                For Each re As Data.Objects.ObjectStateEntry In ms
+                For Each re As Data.Entity.Core.Objects.ObjectStateEntry In ms
                     Dim rec As recaudaciones = re.Entity
                     ' Only rows with a liquidador and Tipo Recaudacion affect balances; other
                     ' added rows are saved without changing any total.
@@ -262,10 +262,10 @@ Public Class Utilidades
             Throw New Exception(ex.Message, ex)
         End Try
     End Sub
-    Private Shared Sub ActualizaRecaudacionesEliminadas(bd As velsanorEntities, ByVal mre As IEnumerable(Of Data.Objects.ObjectStateEntry))
+    Private Shared Sub ActualizaRecaudacionesEliminadas(bd As velsanorEntities, ByVal mre As IEnumerable(Of Data.Entity.Core.Objects.ObjectStateEntry))
         Try
             If mre.Count > 0 Then
-                For Each re As Data.Objects.ObjectStateEntry In mre
+                For Each re As Data.Entity.Core.Objects.ObjectStateEntry In mre
                     ' Values are read from OriginalValues so that a deleted or modified row
                     ' reverses what was stored, not what the entity holds now. The related rows
                     ' are then fetched by id. DBNull marks a missing liquidador or conciliación,
@@ -289,10 +289,10 @@ Public Class Utilidades
             Throw New Exception(ex.Message, ex)
         End Try
     End Sub
-    Private Shared Sub ActualizaLiquidacionesAñadidas(bd As velsanorEntities, ByVal mrec As IEnumerable(Of Data.Objects.ObjectStateEntry))
+    Private Shared Sub ActualizaLiquidacionesAñadidas(bd As velsanorEntities, ByVal mrec As IEnumerable(Of Data.Entity.Core.Objects.ObjectStateEntry))
         Try
             If mrec.Count > 0 Then
-                For Each re As Data.Objects.ObjectStateEntry In mrec
+                For Each re As Data.Entity.Core.Objects.ObjectStateEntry In mrec
                     Dim liq As liquidaciones = re.Entity
                     If liq.idLiquidador IsNot Nothing Then
                         ActualizaLiquidaciones(bd, liq.entidades, liq.conciliaciones, liq.Estado, liq.Importe, 1)
@@ -303,10 +303,10 @@ Public Class Utilidades
             Throw New Exception(ex.Message, ex)
         End Try
     End Sub
-    Private Shared Sub ActualizaliquidacionesEliminadas(bd As velsanorEntities, ByVal mre As IEnumerable(Of Data.Objects.ObjectStateEntry))
+    Private Shared Sub ActualizaliquidacionesEliminadas(bd As velsanorEntities, ByVal mre As IEnumerable(Of Data.Entity.Core.Objects.ObjectStateEntry))
         Try
             If mre.Count > 0 Then
-                For Each re As Data.Objects.ObjectStateEntry In mre
+                For Each re As Data.Entity.Core.Objects.ObjectStateEntry In mre
                     Dim rec = re.OriginalValues
                     If rec("idLiquidador").GetType <> GetType(DBNull) Then
                         Dim idLiquidador As Integer = rec("idLiquidador")

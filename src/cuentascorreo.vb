@@ -6,10 +6,10 @@ Option Explicit On
 ''' account holds a collection of e-mails that point back to it.
 ''' </summary>
 <Serializable(),  _
- System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="velsanorModel", Name:="cuentascorreo"),  _
+ System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="velsanorModel", Name:="cuentascorreo"),  _
  System.Runtime.Serialization.DataContractAttribute(IsReference:=true)>  _
 Public Class cuentascorreo
-    Inherits System.Data.Objects.DataClasses.EntityObject
+    Inherits System.Data.Entity.Core.Objects.DataClasses.EntityObject
     
     '''<summary>
     '''Create a new cuentascorreo object.
@@ -25,7 +25,7 @@ Public Class cuentascorreo
     '''<summary>
     '''No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property idCuenta() As Integer
         Get
@@ -36,7 +36,7 @@ Public Class cuentascorreo
             ' account does not count as a key change.
             If (Me._idCuenta <> value) Then
                 Me.ReportPropertyChanging("idCuenta")
-                Me._idCuenta = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idCuenta")
+                Me._idCuenta = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idCuenta")
                 Me.ReportPropertyChanged("idCuenta")
             End If
         End Set
@@ -46,7 +46,7 @@ Public Class cuentascorreo
     '''<summary>
     '''No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property Codigo() As String
         Get
@@ -56,7 +56,7 @@ Public Class cuentascorreo
             Me.ReportPropertyChanging("Codigo")
             ' The True argument lets Nothing through. This applies equally to the server, sender,
             ' account and password strings.
-            Me._Codigo = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Codigo")
+            Me._Codigo = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Codigo")
             Me.ReportPropertyChanged("Codigo")
         End Set
     End Property
@@ -65,7 +65,7 @@ Public Class cuentascorreo
     '''<summary>
     '''No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property ServidorSMTP() As String
         Get
@@ -73,7 +73,7 @@ Public Class cuentascorreo
         End Get
         Set
             Me.ReportPropertyChanging("ServidorSMTP")
-            Me._ServidorSMTP = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "ServidorSMTP")
+            Me._ServidorSMTP = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "ServidorSMTP")
             Me.ReportPropertyChanged("ServidorSMTP")
         End Set
     End Property
@@ -82,7 +82,7 @@ Public Class cuentascorreo
     '''<summary>
     '''No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property Remitente() As String
         Get
@@ -90,7 +90,7 @@ Public Class cuentascorreo
         End Get
         Set
             Me.ReportPropertyChanging("Remitente")
-            Me._Remitente = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Remitente")
+            Me._Remitente = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Remitente")
             Me.ReportPropertyChanged("Remitente")
         End Set
     End Property
@@ -99,7 +99,7 @@ Public Class cuentascorreo
     '''<summary>
     '''No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property CuentaCorreo() As String
         Get
@@ -107,7 +107,7 @@ Public Class cuentascorreo
         End Get
         Set
             Me.ReportPropertyChanging("CuentaCorreo")
-            Me._CuentaCorreo = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "CuentaCorreo")
+            Me._CuentaCorreo = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "CuentaCorreo")
             Me.ReportPropertyChanged("CuentaCorreo")
         End Set
     End Property
@@ -116,7 +116,7 @@ Public Class cuentascorreo
     '''<summary>
     '''No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property Password() As String
         Get
@@ -124,7 +124,7 @@ Public Class cuentascorreo
         End Get
         Set
             Me.ReportPropertyChanging("Password")
-            Me._Password = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Password")
+            Me._Password = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Password")
             Me.ReportPropertyChanged("Password")
         End Set
     End Property
@@ -133,7 +133,7 @@ Public Class cuentascorreo
     '''<summary>
     '''No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property Puerto() As  System.Nullable(Of Integer)
         Get
@@ -143,7 +143,7 @@ Public Class cuentascorreo
             Me.ReportPropertyChanging("Puerto")
             ' Nothing is stored as is, with no range check. Any value from Integer.MinValue to
             ' Integer.MaxValue is accepted here.
-            Me._Puerto = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "Puerto")
+            Me._Puerto = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "Puerto")
             Me.ReportPropertyChanged("Puerto")
         End Set
     End Property
@@ -152,7 +152,7 @@ Public Class cuentascorreo
     '''<summary>
     '''No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property SSL() As  System.Nullable(Of Boolean)
         Get
@@ -161,7 +161,7 @@ Public Class cuentascorreo
         Set
             Me.ReportPropertyChanging("SSL")
             ' Nothing stays Nothing. Whoever reads this must choose how to treat a missing flag.
-            Me._SSL = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "SSL")
+            Me._SSL = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "SSL")
             Me.ReportPropertyChanged("SSL")
         End Set
     End Property
@@ -173,20 +173,20 @@ Public Class cuentascorreo
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("velsanorModel", "correos_correos_cuentas", "correos")>  _
-    Public Property correos() As Global.System.Data.Objects.DataClasses.EntityCollection(Of correos)
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("velsanorModel", "correos_correos_cuentas", "correos")>  _
+    Public Property correos() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of correos)
         Get
             ' Always returns a collection object, never Nothing. It is empty until the related
             ' e-mails are loaded or added. The association string must stay identical to the one
             ' in correos.
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of correos)("velsanorModel.correos_correos_cuentas", "correos")
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of correos)("velsanorModel.correos_correos_cuentas", "correos")
         End Get
         Set
             ' Nothing is ignored, so assigning Nothing never clears the collection. Non-empty
             ' collections are attached only through InitializeRelatedCollection, as used when an
             ' account is deserialized.
             If (Not (value) Is Nothing) Then
-                CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of correos)("velsanorModel.correos_correos_cuentas", "correos", value)
+                CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of correos)("velsanorModel.correos_correos_cuentas", "correos", value)
             End If
         End Set
     End Property

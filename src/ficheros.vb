@@ -3,8 +3,8 @@ Option Explicit On
 
 Imports System
 Imports System.Runtime.Serialization
-Imports System.Data.Objects
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects
+Imports System.Data.Entity.Core.Objects.DataClasses
 Imports System.Xml.Serialization
 
 ''' <summary>
@@ -13,7 +13,7 @@ Imports System.Xml.Serialization
 ''' instead of recursing.
 ''' </summary>
 <Serializable(), _
- System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="velsanorModel", Name:="ficheros"), _
+ System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="velsanorModel", Name:="ficheros"), _
  DataContract(IsReference:=True)> _
 Public Class ficheros
     Inherits EntityObject

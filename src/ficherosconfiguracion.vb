@@ -4,8 +4,8 @@ Option Explicit On
 Imports System
 Imports System.ComponentModel
 Imports System.Runtime.Serialization
-Imports System.Data.Objects
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects
+Imports System.Data.Entity.Core.Objects.DataClasses
 Imports System.Xml.Serialization
 
 ''' <summary>
@@ -13,7 +13,7 @@ Imports System.Xml.Serialization
 ''' link to usuarios, when serialized with DataContract.
 ''' </summary>
 <Serializable(), _
- System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="velsanorModel", Name:="ficherosconfiguracion"), _
+ System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="velsanorModel", Name:="ficherosconfiguracion"), _
  DataContract(IsReference:=True)> _
 Public Class ficherosconfiguracion
     Inherits EntityObject

@@ -4,8 +4,8 @@ Option Explicit On
 Imports System
 Imports System.ComponentModel
 Imports System.Runtime.Serialization
-Imports System.Data.Objects
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects
+Imports System.Data.Entity.Core.Objects.DataClasses
 Imports System.Xml.Serialization
 
 ''' <summary>
@@ -13,7 +13,7 @@ Imports System.Xml.Serialization
 ''' mandatory; FechaProcesado is the only value column that may be Nothing.
 ''' </summary>
 <Serializable(), _
- System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="velsanorModel", Name:="ficherosrecaudadoras"), _
+ System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="velsanorModel", Name:="ficherosrecaudadoras"), _
  DataContract(IsReference:=True)> _
 Public Class ficherosrecaudadoras
     Inherits EntityObject

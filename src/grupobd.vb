@@ -3,8 +3,8 @@ Option Explicit On
 
 Imports System
 Imports System.Runtime.Serialization
-Imports System.Data.Objects
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects
+Imports System.Data.Entity.Core.Objects.DataClasses
 Imports System.Xml.Serialization
 
 ''' <summary>
@@ -12,7 +12,7 @@ Imports System.Xml.Serialization
 ''' collections point back to this group during DataContract serialization without recursing.
 ''' </summary>
 <Serializable(), _
- System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="velsanorModel", Name:="grupobd"), _
+ System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="velsanorModel", Name:="grupobd"), _
  DataContract(IsReference:=True)> _
 Public Class grupobd
     Inherits EntityObject

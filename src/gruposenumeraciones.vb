@@ -3,15 +3,15 @@ Option Explicit On
 
 Imports System
 Imports System.Runtime.Serialization
-Imports System.Data.Objects
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects
+Imports System.Data.Entity.Core.Objects.DataClasses
 Imports System.Xml.Serialization
 
 ''' <summary>
 ''' A group of enumerations. Grupo and Oculto are mandatory, and Descripcion is optional.
 ''' </summary>
 <Serializable(), _
- System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="velsanorModel", Name:="gruposenumeraciones"), _
+ System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="velsanorModel", Name:="gruposenumeraciones"), _
  DataContract(IsReference:=True)> _
 Public Class gruposenumeraciones
     Inherits EntityObject

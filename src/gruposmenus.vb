@@ -3,8 +3,8 @@ Option Explicit On
 
 Imports System
 Imports System.Runtime.Serialization
-Imports System.Data.Objects
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects
+Imports System.Data.Entity.Core.Objects.DataClasses
 Imports System.Xml.Serialization
 
 ''' <summary>
@@ -12,7 +12,7 @@ Imports System.Xml.Serialization
 ''' finite under DataContract serialization.
 ''' </summary>
 <Serializable(), _
- System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="velsanorModel", Name:="gruposmenus"), _
+ System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="velsanorModel", Name:="gruposmenus"), _
  DataContract(IsReference:=True)> _
 Public Class gruposmenus
     Inherits EntityObject

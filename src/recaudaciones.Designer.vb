@@ -3,9 +3,9 @@ Option Explicit On
 
 Imports System
 Imports System.ComponentModel
-Imports System.Data.EntityClient
-Imports System.Data.Objects
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.EntityClient
+Imports System.Data.Entity.Core.Objects
+Imports System.Data.Entity.Core.Objects.DataClasses
 Imports System.Linq
 Imports System.Runtime.Serialization
 Imports System.Xml.Serialization
@@ -17,10 +17,10 @@ Imports System.Xml.Serialization
 ''' No hay documentación disponible.
 ''' </summary>
 <System.Serializable(), _
- System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="velsanorModel", Name:="recaudaciones"), _
+ System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="velsanorModel", Name:="recaudaciones"), _
  System.Runtime.Serialization.DataContractAttribute(IsReference:=true)> _
 Public Class recaudaciones
-	Inherits System.Data.Objects.DataClasses.EntityObject
+	Inherits System.Data.Entity.Core.Objects.DataClasses.EntityObject
 	#Region "Método de generación de factoría"
 
 	''' <summary>

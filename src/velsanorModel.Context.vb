@@ -1,5 +1,5 @@
 Partial Public Class liquidaciones
-    Inherits System.Data.Objects.DataClasses.EntityObject
+    Inherits System.Data.Entity.Core.Objects.DataClasses.EntityObject
 
     Public ReadOnly Property DescripcionEstado() As String
         Get

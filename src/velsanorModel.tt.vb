@@ -2,7 +2,7 @@ Option Strict Off
 Imports System
 Imports System.Collections.Generic
 Imports System.ComponentModel
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects.DataClasses
 Imports System.Runtime.Serialization
 Imports System.Xml.Serialization
 

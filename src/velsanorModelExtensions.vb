@@ -1,4 +1,4 @@
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects.DataClasses
 Imports System.Runtime.Serialization
 ''' <summary>
 ''' Hand-mapped entity for a database view. The EdmEntityType namespace and name, and every property
