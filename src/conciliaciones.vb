@@ -22,18 +22,16 @@ Partial Public Class conciliaciones
     '''</summary>
     '''<param name="idConciliacion">Valor inicial de la propiedad'idConciliacion'.</param>
     '''<param name="idEntidad">Valor inicial de la propiedad'idEntidad'.</param>
-    '''<param name="estado">Valor inicial de la propiedad'Estado'.</param>
     '''<param name="totalLiquidacion">Valor inicial de la propiedad'TotalLiquidacion'.</param>
     '''<param name="totalRecaudacion">Valor inicial de la propiedad'TotalRecaudacion'.</param>
     '''<param name="diferencia">Valor inicial de la propiedad'Diferencia'.</param>
     '''<param name="totalLiquidacionCI">Valor inicial de la propiedad'TotalLiquidacionCI'.</param>
     '''<param name="totalRecaudacionCI">Valor inicial de la propiedad'TotalRecaudacionCI'.</param>
     '''<param name="diferenciaCI">Valor inicial de la propiedad'DiferenciaCI'.</param>
-    Public Shared Function Createconciliaciones(idConciliacion As Global.System.Int32, idEntidad As Global.System.Int32, estado As Global.System.Int32, totalLiquidacion As Global.System.Double, totalRecaudacion As Global.System.Double, diferencia As Global.System.Double, totalLiquidacionCI As Global.System.Double, totalRecaudacionCI As Global.System.Double, diferenciaCI As Global.System.Double) As conciliaciones
+    Public Shared Function Createconciliaciones(idConciliacion As Global.System.Int32, idEntidad As Global.System.Int32, totalLiquidacion As Global.System.Double, totalRecaudacion As Global.System.Double, diferencia As Global.System.Double, totalLiquidacionCI As Global.System.Double, totalRecaudacionCI As Global.System.Double, diferenciaCI As Global.System.Double) As conciliaciones
         Dim conciliaciones As New conciliaciones()
         conciliaciones.idConciliacion = idConciliacion
         conciliaciones.idEntidad = idEntidad
-        conciliaciones.Estado = estado
         conciliaciones.TotalLiquidacion = totalLiquidacion
         conciliaciones.TotalRecaudacion = totalRecaudacion
         conciliaciones.Diferencia = diferencia
@@ -102,9 +100,9 @@ Partial Public Class conciliaciones
     '''<summary>
     '''No hay ningún doc disponible en la tabla de metadatos.
     '''</summary>
-    <EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false)>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>
     <DataMemberAttribute()>
-    Public Property Estado() As Global.System.Int32
+    Public Property Estado() As Global.System.Nullable(Of Global.System.Int32)
         Get
             Return Me._Estado
         End Get
@@ -114,7 +112,7 @@ Partial Public Class conciliaciones
             Me.ReportPropertyChanged("Estado")
         End Set
     End Property
-    Private _Estado As Global.System.Int32
+    Private _Estado As Global.System.Nullable(Of Global.System.Int32)
 
     '''<summary>
     '''No hay ningún doc disponible en la tabla de metadatos.

@@ -23,7 +23,7 @@ CREATE TABLE `conciliaciones` (
   `idConciliacion` INT NOT NULL AUTO_INCREMENT,
   `idEntidad` INT NOT NULL,
   `idFactura` INT,
-  `Estado` INT NOT NULL,
+  `Estado` INT,
   `TotalLiquidacion` DOUBLE NOT NULL,
   `TotalRecaudacion` DOUBLE NOT NULL,
   `Diferencia` DOUBLE NOT NULL,
