@@ -404,7 +404,7 @@ Public Class Utilidades
             Dim para As String = "logs@empresa.example"
             ' Line breaks get a "<br />" so the trace keeps its layout when the body is shown as
             ' HTML.
-            If mensaje IsNot Nothing Then mensaje = mensaje.Replace(vbNewLine, vbNewLine & "<br />")
+            If mensaje IsNot Nothing Then mensaje = mensaje.Replace(vbLf, vbLf & "<br />")
             tsl5.Correo.Funciones.EnviaCorreo(servidorsmtp, para, de, "Error en GestionVelsaNor", mensaje, Nothing, "", "", "", "", 25, False)
         Catch ex2 As Exception
         End Try

@@ -20,11 +20,15 @@ Namespace bdRecaudacion
             Me.CadenaConexion = CadenaConexion
         End Sub
 
-        ''' <summary>The rows of tblPersonal, read anew on each use.</summary>
+        ''' <summary>
+        ''' The rows of tblPersonal that have an NTrafico, read anew on each use. The library only
+        ''' matches rows by NTrafico: the real query does it in SQL, where a row without one never
+        ''' matches, but compared here in memory such a row would throw, so it is left out.
+        ''' </summary>
         Public ReadOnly Property TblPersonal As IQueryable(Of tblPersonal)
             Get
                 Dim filas As New List(Of tblPersonal)
-                Using conexion As New MySqlConnection(CadenaConexion), orden As New MySqlCommand("SELECT NTrafico, NombreCompleto FROM tblPersonal", conexion)
+                Using conexion As New MySqlConnection(CadenaConexion), orden As New MySqlCommand("SELECT NTrafico, NombreCompleto FROM tblPersonal WHERE NTrafico IS NOT NULL", conexion)
                     conexion.Open()
                     Using lector = orden.ExecuteReader()
                         While lector.Read()
