@@ -9,15 +9,16 @@ Module Conexion
 
     ''' <summary>A context as the program opens it, after the user of the stamps has been set.</summary>
     Function Abrir(Optional SinEnventoSavingChanges As Boolean = False) As velsanorEntities
-        Utilidades.CbdVelsanor = Ajustes()
+        Dim bbdd = Ajustes()
+        Utilidades.CbdVelsanor = bbdd
         If Utilidades.idUsuario = 0 Then
-            Using bd = Utilidades.NuevaConexion(Utilidades.CbdVelsanor, True)
+            Using bd = Utilidades.NuevaConexion(bbdd, True)
                 Dim usuario As New usuarios With {.Usuario = "pruebas", .grupobd = New grupobd With {.Descripcion = "pruebas"}}
                 bd.usuarios.AddObject(usuario)
                 bd.SaveChanges()
                 Utilidades.idUsuario = usuario.idUsuario
             End Using
         End If
-        Return Utilidades.NuevaConexion(Utilidades.CbdVelsanor, SinEnventoSavingChanges)
+        Return Utilidades.NuevaConexion(bbdd, SinEnventoSavingChanges)
     End Function
 End Module
