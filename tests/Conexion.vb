@@ -11,14 +11,16 @@ Module Conexion
     Function Abrir(Optional SinEnventoSavingChanges As Boolean = False) As velsanorEntities
         Dim bbdd = Ajustes()
         Utilidades.CbdVelsanor = bbdd
-        If Utilidades.idUsuario = 0 Then
-            Using bd = Utilidades.NuevaConexion(bbdd, True)
-                Dim usuario As New usuarios With {.Usuario = "pruebas", .grupobd = New grupobd With {.Descripcion = "pruebas"}}
-                bd.usuarios.AddObject(usuario)
-                bd.SaveChanges()
-                Utilidades.idUsuario = usuario.idUsuario
-            End Using
-        End If
+        SyncLock GetType(Conexion)
+            If Utilidades.idUsuario = 0 Then
+                Using bd = Utilidades.NuevaConexion(bbdd, True)
+                    Dim usuario As New usuarios With {.Usuario = "pruebas", .grupobd = New grupobd With {.Descripcion = "pruebas"}}
+                    bd.usuarios.AddObject(usuario)
+                    bd.SaveChanges()
+                    Utilidades.idUsuario = usuario.idUsuario
+                End Using
+            End If
+        End SyncLock
         Return Utilidades.NuevaConexion(bbdd, SinEnventoSavingChanges)
     End Function
 End Module
