@@ -1,7 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports System.Data.Entity.Core.EntityClient
 Imports System.Data.Entity.Core.Metadata.Edm
 Imports System.Data.Entity.Core.Objects
 Imports System.Data.Entity.Core.Objects.DataClasses
