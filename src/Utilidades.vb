@@ -27,6 +27,7 @@ Public Class Utilidades
     ''' without reporting it.
     ''' </summary>
     Public Shared Function AhoraSqlServer(Optional ByVal bd As velsanorEntities = Nothing) As Date
+        Dim propia As Boolean = bd Is Nothing
         Try
             If bd Is Nothing Then
                 bd = NuevaConexion(CbdVelsanor)
@@ -34,6 +35,9 @@ Public Class Utilidades
             Return bd.ExecuteStoreQuery(Of Date)("select  SYSDATETIME() as Ahora").First
         Catch ex As Exception
             Return Now
+        Finally
+            ' A context opened here is closed here; one handed in stays with its caller.
+            If propia AndAlso bd IsNot Nothing Then bd.Dispose()
         End Try
     End Function
     Public Shared Function Conectar(Datasource As String, Database As String, Usuario As String, Password As String, Puerto As Integer, SinEnventoSavingChanges As Boolean) As velsanorEntities
@@ -269,9 +273,10 @@ Public Class Utilidades
                     ' Values are read from OriginalValues so that a deleted or modified row
                     ' reverses what was stored, not what the entity holds now. The related rows
                     ' are then fetched by id. DBNull marks a missing liquidador or conciliación,
-                    ' and First throws if an id is not found, which aborts the save.
+                    ' and First throws if an id is not found, which aborts the save. As on the
+                    ' added path, only a stored Tipo Recaudacion had moved any balance.
                     Dim rec = re.OriginalValues
-                    If rec("idLiquidador").GetType <> GetType(DBNull) Then
+                    If rec("idLiquidador").GetType <> GetType(DBNull) AndAlso rec("Tipo") = TiposRecaudacion.Recaudacion Then
                         Dim idLiquidador As Integer = rec("idLiquidador")
                         Dim estado As Integer = rec("Estado")
                         Dim Importe As Double = rec("Importe")

@@ -14,6 +14,7 @@ Namespace bdRecaudacion
     End Class
 
     Public Class RecaudacionEntities
+        Implements IDisposable
         Private ReadOnly CadenaConexion As String
 
         Public Sub New(CadenaConexion As String)
@@ -40,6 +41,10 @@ Namespace bdRecaudacion
                 Return filas.AsQueryable
             End Get
         End Property
+
+        ''' <summary>Each read opens and closes its own connection, so there is nothing left to release.</summary>
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
     End Class
 
     Public Class Utilidades

@@ -84,6 +84,11 @@ Public Class GuardadoTests
             bd.SaveChanges()
             Assert.Equal({90.0, 100.0, 0.0, 500.0}, {c.entidades.SaldoProvisional, c.entidades.SaldoConciliado, c.TotalRecaudacion, c.Diferencia})
             Assert.Equal({15.0, 485.0}, {c.TotalRecaudacionCI, c.DiferenciaCI})
+            retirada.Importe = 8
+            bd.SaveChanges()
+            bd.recaudaciones.DeleteObject(retirada)
+            bd.SaveChanges()
+            Assert.Equal({90.0, 100.0, 0.0, 500.0}, {c.entidades.SaldoProvisional, c.entidades.SaldoConciliado, c.TotalRecaudacion, c.Diferencia})
         End Using
     End Sub
 
