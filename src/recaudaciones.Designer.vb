@@ -833,7 +833,7 @@ Public Class recaudaciones
 		Get
 			Dim valor As Nullable(Of Integer) = Me.Estado
 			If valor.HasValue Then
-				If (Tipo = 0) Then
+				If (Tipo = Estados.TipoRecaudacion.DEPOSITO) Then
 					Return CType(valor.Value, Estados.EstadosRecaudacion).ToString.Replace("_", " ")
 				Else
 					Return CType(valor.Value, Estados.EstadosRetiradaEfectivo).ToString.Replace("_", " ")
